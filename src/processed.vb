@@ -7,9 +7,7 @@ Public Class processed
         ' Any other act value leaves this screen open.
         If act = "withdraw" Then
             If pcode = str Then
-                ' Strictly less, so a withdrawal equal to the balance goes to greater, e.g. cash
-                ' 500, wcash 500.
-                If wcash < cash Then
+                If wcash <= cash Then
                     cash = cash - wcash
                     completed.Show()
                     Me.Close()
