@@ -48,6 +48,13 @@ Public Class JobTests
         ClickOn(button(Screen(Of menus)()))
     End Sub
 
+    ' From account: the cash card button, an amount in withdraw and Enter, then double-click at processed.
+    Private Shared Sub WithdrawAmount(ByVal amount As String)
+        ClickOn(Screen(Of account)().PictureBox8)
+        Enter(Screen(Of withdraw)().TextBox1, amount)
+        DoubleClickOn(Screen(Of processed)())
+    End Sub
+
     <Fact>
     Public Sub StartOpensIntroAndOutlivesIt()
         Dim app As New Global.ATMSv2.My.MyApplication()
@@ -68,9 +75,7 @@ Public Class JobTests
     <Fact>
     Public Sub WithdrawalReducesTheBalance()
         Begin("1234", Function(m) m.PictureBox1)
-        ClickOn(Screen(Of account)().PictureBox8)
-        Enter(Screen(Of withdraw)().TextBox1, "500")
-        DoubleClickOn(Screen(Of processed)())
+        WithdrawAmount("500")
         Assert.Equal(9500.0, Module1.cash)
         DoubleClickOn(Screen(Of completed)())
         DoubleClickOn(Screen(Of please)())
@@ -81,9 +86,7 @@ Public Class JobTests
     Public Sub WithdrawalOfTheWholeBalancePaysOut()
         Module1.cash = 500
         Begin("1234", Function(m) m.PictureBox1)
-        ClickOn(Screen(Of account)().PictureBox8)
-        Enter(Screen(Of withdraw)().TextBox1, "500")
-        DoubleClickOn(Screen(Of processed)())
+        WithdrawAmount("500")
         Screen(Of completed)()
         Assert.Equal(0.0, Module1.cash)
     End Sub
@@ -91,9 +94,7 @@ Public Class JobTests
     <Fact>
     Public Sub OverTheBalanceOffersAnotherAmountOrCancel()
         Begin("1234", Function(m) m.PictureBox1)
-        ClickOn(Screen(Of account)().PictureBox8)
-        Enter(Screen(Of withdraw)().TextBox1, "10001")
-        DoubleClickOn(Screen(Of processed)())
+        WithdrawAmount("10001")
         Dim over As greater = Screen(Of greater)()
         Assert.Equal(10000.0, Module1.cash)
         over.TextBox1.Text = "100"
@@ -160,15 +161,11 @@ Public Class JobTests
     <Fact>
     Public Sub WrongPinIsRetypedAtSorry()
         Begin("9999", Function(m) m.PictureBox1)
-        ClickOn(Screen(Of account)().PictureBox8)
-        Enter(Screen(Of withdraw)().TextBox1, "500")
-        DoubleClickOn(Screen(Of processed)())
+        WithdrawAmount("500")
         Enter(Screen(Of sorry)().TextBox1, "1234")
         Assert.Equal(10000.0, Module1.cash)
         ClickOn(Screen(Of menus)().PictureBox1)
-        ClickOn(Screen(Of account)().PictureBox8)
-        Enter(Screen(Of withdraw)().TextBox1, "500")
-        DoubleClickOn(Screen(Of processed)())
+        WithdrawAmount("500")
         Screen(Of completed)()
         Assert.Equal(9500.0, Module1.cash)
     End Sub
