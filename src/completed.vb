@@ -3,7 +3,7 @@ Public Class completed
     Private Sub completed_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DoubleClick
         ' After a withdrawal this shows please; any other act returns to intro.
         If act = "withdraw" Then
-            [please].Show()
+            please.Show()
             Close()
         Else
             intro.Show()

@@ -1,4 +1,4 @@
-Public Class [greater]
+Public Class greater
 
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         ' Yes marks this as a withdrawal for later screens that read act.
