@@ -2,7 +2,7 @@ Module Module1
     ' The transaction under way: "withdraw", "inquiry" or "pinchange".
     Public act As String
     ' The PIN that the user typed, and the account's PIN.
-    Public str As String
+    Public enteredPin As String
     Public pcode As String = "1234"
     ' A new PIN and its confirmation.
     Public pcode1 As String

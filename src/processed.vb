@@ -1,12 +1,12 @@
 Public Class processed
 
     ''' <summary>
-    ''' Every action first compares pcode with str, and a mismatch shows sorry.
+    ''' Every action first compares pcode with enteredPin, and a mismatch shows sorry.
     ''' </summary>
     Private Sub processed_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick
         ' Any other act value leaves this screen open.
         If act = "withdraw" Then
-            If pcode = str Then
+            If pcode = enteredPin Then
                 If wcash <= cash Then
                     cash = cash - wcash
                     completed.Show()
@@ -20,7 +20,7 @@ Public Class processed
                 Me.Close()
             End If
         ElseIf act = "pinchange" Then
-            If pcode = str Then
+            If pcode = enteredPin Then
                 If pcode1 = pcode2 Then
                     pcode = pcode1
                     ' Both entries are cleared on either outcome.
@@ -42,7 +42,7 @@ Public Class processed
             End If
 
         ElseIf act = "inquiry" Then
-            If pcode = str Then
+            If pcode = enteredPin Then
                 inquiry.Show()
                 Me.Close()
             Else

@@ -15,8 +15,8 @@ Public Class sorry
 
         If e.KeyCode = Keys.Enter Then
             menus.Show()
-            ' The retyped PIN replaces str, which processed compares with pcode.
-            str = TextBox1.Text
+            ' The retyped PIN replaces enteredPin, which processed compares with pcode.
+            enteredPin = TextBox1.Text
             Me.Close()
         End If
 

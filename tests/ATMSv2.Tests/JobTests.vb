@@ -5,7 +5,7 @@ Public Class JobTests
 
     Public Sub New()
         Module1.act = Nothing
-        Module1.str = Nothing
+        Module1.enteredPin = Nothing
         Module1.pcode = "1234"
         Module1.pcode1 = Nothing
         Module1.pcode2 = Nothing
@@ -68,7 +68,7 @@ Public Class JobTests
     <Fact>
     Public Sub PinEntryOpensMenus()
         Begin("1234", Function(m) m.PictureBox1)
-        Assert.Equal("1234", Module1.str)
+        Assert.Equal("1234", Module1.enteredPin)
         Assert.Equal("withdraw", Module1.act)
     End Sub
 
