@@ -1,13 +1,13 @@
 Public Class reenter
-    Dim test As String = ""
+    Dim submitted As String = ""
     Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
 
 
         If e.KeyCode = Keys.Enter Then
             pcode2 = TextBox1.Text
             processed.Show()
-            ' test must be set before Close, because FormClosed reads it.
-            test = "1"
+            ' submitted must be set before Close, because FormClosed reads it.
+            submitted = "1"
             Me.Close()
         End If
     End Sub
@@ -16,7 +16,7 @@ Public Class reenter
     ''' Any close other than Enter or double-click shows cancelled, such as the title bar close.
     ''' </summary>
     Private Sub reenter_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        If test = "1" Then
+        If submitted = "1" Then
             'do nothing
         Else
             cancelled.Show()
@@ -27,7 +27,7 @@ Public Class reenter
 
         pcode2 = TextBox1.Text
         processed.Show()
-        test = "1"
+        submitted = "1"
         Me.Close()
     End Sub
 End Class
