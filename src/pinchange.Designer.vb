@@ -53,6 +53,5 @@ Partial Class pinchange
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents txt_pin As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 End Class

@@ -51,6 +51,5 @@ Partial Class reenter
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents txt_pin As System.Windows.Forms.TextBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
 End Class
