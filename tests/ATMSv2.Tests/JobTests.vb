@@ -55,6 +55,13 @@ Public Class JobTests
         DoubleClickOn(Screen(Of processed)())
     End Sub
 
+    ' Starts at intro with a PIN and asks for the balance: account's cash card button, then double-click at processed.
+    Private Shared Sub AskBalance(ByVal pin As String)
+        Begin(pin, Function(m) m.PictureBox2)
+        ClickOn(Screen(Of account)().PictureBox8)
+        DoubleClickOn(Screen(Of processed)())
+    End Sub
+
     <Fact>
     Public Sub StartOpensIntroAndOutlivesIt()
         Dim app As New Global.ATMSv2.My.MyApplication()
@@ -114,9 +121,7 @@ Public Class JobTests
     <Fact>
     Public Sub BalanceInquiryShowsTheBalance()
         Module1.cash = 9500
-        Begin("1234", Function(m) m.PictureBox2)
-        ClickOn(Screen(Of account)().PictureBox8)
-        DoubleClickOn(Screen(Of processed)())
+        AskBalance("1234")
         Dim balance As inquiry = Screen(Of inquiry)()
         Assert.Equal("9500", balance.TextBox1.Text)
         DoubleClickOn(balance)
@@ -139,14 +144,10 @@ Public Class JobTests
         DoubleClickOn(Screen(Of completed)())
         Assert.Equal("4321", Module1.pcode)
 
-        Begin("1234", Function(m) m.PictureBox2)
-        ClickOn(Screen(Of account)().PictureBox8)
-        DoubleClickOn(Screen(Of processed)())
+        AskBalance("1234")
         Screen(Of sorry)().Dispose()
 
-        Begin("4321", Function(m) m.PictureBox2)
-        ClickOn(Screen(Of account)().PictureBox8)
-        DoubleClickOn(Screen(Of processed)())
+        AskBalance("4321")
         Screen(Of inquiry)()
     End Sub
 
